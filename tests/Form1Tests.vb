@@ -17,15 +17,21 @@ Public Class Form1Tests
         Assert.NotNull(form.Icon)
     End Sub
 
+    ' Bounds 0 (or the given first bound) and 10, point 5, values 100 and 200.
+    Private Shared Function ShowFilledForm(firstBound As String) As Global.interpolace.Form1
+        Dim form As New Global.interpolace.Form1()
+        form.Show()
+        form.txtp1h1.Text = firstBound
+        form.txtp1h2.Text = "10"
+        form.txtp1h0.Text = "5"
+        form.txtp2h1.Text = "100"
+        form.txtp2h2.Text = "200"
+        Return form
+    End Function
+
     <Fact>
     Public Sub InterpolujComputesValueAtPoint()
-        Using form As New Global.interpolace.Form1()
-            form.Show()
-            form.txtp1h1.Text = "0"
-            form.txtp1h2.Text = "10"
-            form.txtp1h0.Text = "5"
-            form.txtp2h1.Text = "100"
-            form.txtp2h2.Text = "200"
+        Using form = ShowFilledForm("0")
             form.interpoluj.PerformClick()
             Assert.Equal("150", form.txtp2h0.Text)
         End Using
@@ -33,13 +39,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub InterpolujRefusesNonNumbers()
-        Using form As New Global.interpolace.Form1()
-            form.Show()
-            form.txtp1h1.Text = "abc"
-            form.txtp1h2.Text = "10"
-            form.txtp1h0.Text = "5"
-            form.txtp2h1.Text = "100"
-            form.txtp2h2.Text = "200"
+        Using form = ShowFilledForm("abc")
             Dim shown As String = Nothing
             Using timer As New Timer With {.Interval = 200}
                 AddHandler timer.Tick,
@@ -65,11 +65,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub NulujEmptiesAllFields()
-        Using form As New Global.interpolace.Form1()
-            form.Show()
-            For Each box In {form.txtp1h1, form.txtp1h0, form.txtp1h2, form.txtp2h1, form.txtp2h0, form.txtp2h2}
-                box.Text = "1"
-            Next
+        Using form = ShowFilledForm("0")
+            form.txtp2h0.Text = "150"
             form.nuluj.PerformClick()
             For Each box In {form.txtp1h1, form.txtp1h0, form.txtp1h2, form.txtp2h1, form.txtp2h0, form.txtp2h2}
                 Assert.Equal("", box.Text)
